@@ -5,6 +5,9 @@ Partial Public Class TeamInfo_Edit
     Inherits System.Windows.Forms.Form
 
     Private Sub KitTextureID_tmp_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KitTextureID_tmp.SelectedIndexChanged
+        ' This combo box is the texture list the user sees, and SaveData writes KitTextureID, so
+        ' the choice is handed on to it.
+        KitTextureID.SelectedIndex = KitTextureID_tmp.SelectedIndex
         ' Index 0 is the entry for no kit, so every ID box is set to "No". Kit entries sit at the
         ' kit value plus one.
         If KitTextureID_tmp.SelectedIndex > 0 Then
@@ -89,6 +92,11 @@ Partial Public Class TeamInfo_Edit
 
     Private Sub Refresh_Face_HairBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Refresh_Face_HairBox.Click
         Dim adjust As Boolean = False
+        Dim chosen As Integer = KitTextureID.SelectedIndex
+        ' The tags are built anew on the untagged entries of KitTextureID, the same list.
+        For i = 0 To KitTextureID.Items.Count - 1
+            KitTextureID_tmp.Items.Item(i) = KitTextureID.Items.Item(i).ToString
+        Next
         TeamList.Items.Clear()
         ' This copies the main form's team list so the same index picks the same team's kit
         ' offset.
@@ -114,6 +122,10 @@ Partial Public Class TeamInfo_Edit
                 KitTextureID_tmp.Items.Insert(selectedValue + 1, teamValue)
             End If
         Next
+        ' The loop moved the selections, so they are put back on the editor's team and texture
+        ' before SaveData reads them.
+        TeamList.SelectedIndex = MainForm.lblINDEX.Text
+        KitTextureID_tmp.SelectedIndex = chosen
     End Sub
 
     Private Sub cmd_ExportTeamSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_ExportTeamSetting.Click
