@@ -12,10 +12,10 @@ Partial Public Class TeamInfo_Edit
         ''' </summary>
         Public Shared Function Import(ByVal str As String)
             Dim sHeader As String
-            sHeader = Mid(str, 1, 47)
-            ' Only text whose opening matches this literal is parsed. Anything else leaves every
+            sHeader = Mid(str, 1, 49)
+            ' Only text that opens with the line Export writes is parsed. Anything else leaves every
             ' control unchanged and shows the error box.
-            If sHeader = "### Data From Kit Relink 2012 By LanreLin ###" Then
+            If sHeader = "### Data From Kit Relink 2012 By SampleAuthor ###" Then
                 ' ID_K_L_Co holds where the value starts and ID_K_L holds how many characters to
                 ' read. Both are set again before each field.
                 Dim ID_K As String
@@ -29,13 +29,14 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L_Co = InStr(str, "[TEXTURE ID]") + Len("[TEXTURE ID]")
                 ID_K_L = 1
                 ' This scan never tests the first value character, only those after it, so every
-                ' value needs at least one character. The offset i of the first "[" is the value
-                ' length: in "[TEXTURE ID]12[" the "[" is at i = 2, so "12" is read. If no "["
-                ' appears within the loop's limit, the length stays 1 and only the first character
-                ' is read. Every field below repeats this scan with a limit of 4 or 3.
+                ' value needs at least one character. Each line ends with CR LF, so the offset i of
+                ' the first CR is the value length: in "[TEXTURE ID]12" & vbCrLf the CR is at i = 2,
+                ' so "12" is read. If no CR appears within the loop's limit, the length stays 1 and
+                ' only the first character is read. Every field below repeats this scan with a
+                ' limit of 4 or 3.
                 For i = 1 To 4
                     ID_K = Mid(str, ID_K_L_Co + i, 1)
-                    If ID_K = "[" Then
+                    If ID_K = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -48,12 +49,12 @@ Partial Public Class TeamInfo_Edit
 
                 Dim GK_M As String
                 ID_K_L_Co = InStr(str, "{GK}[MODEL]") + Len("{GK}[MODEL]")
-                ' ID_K_L is reset to 1 before each scan. A scan that finds no "[" then reads one
+                ' ID_K_L is reset to 1 before each scan. A scan that finds no CR then reads one
                 ' character, not the previous field's length.
                 ID_K_L = 1
                 For i = 1 To 4
                     GK_M = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_M = "[" Then
+                    If GK_M = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -67,24 +68,24 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     GK_NN = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_NN = "[" Then
+                    If GK_NN = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
                 Next
-                ' At most 3 characters reach VB's implicit Boolean conversion. "True[" finds no
-                ' "[" within 3 characters, so it is read as "T" and throws. The flag must be
+                ' At most 3 characters reach VB's implicit Boolean conversion. "True" finds no CR
+                ' within 3 characters, so it is read as "T" and throws. The flag must be
                 ' numeric text such as "0" or "-1", where any nonzero number gives True.
                 TeamInfo_Edit.GK_Name_OnOff.Checked = Mid(str, InStr(str, "{GK}[NAME]") + Len("{GK}[NAME]"), ID_K_L)
 
                 Dim GK_Y As String
                 ID_K_L_Co = InStr(str, "{GK}[Y]") + Len("{GK}[Y]")
                 ID_K_L = 1
-                ' Name position fields allow up to four characters before the "[". For example,
-                ' "{GK}[Y]120[" yields "120".
+                ' Name position fields allow up to four characters before the CR. For example,
+                ' "{GK}[Y]120" & vbCrLf yields "120".
                 For i = 1 To 4
                     GK_Y = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_Y = "[" Then
+                    If GK_Y = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -96,7 +97,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     GK_S = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_S = "[" Then
+                    If GK_S = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -108,7 +109,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     GK_C = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_C = "[" Then
+                    If GK_C = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -120,7 +121,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     GK_KS = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_KS = "[" Then
+                    If GK_KS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -135,7 +136,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     GK_BNY = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_BNY = "[" Then
+                    If GK_BNY = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -149,7 +150,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     GK_BNS = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_BNS = "[" Then
+                    If GK_BNS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -161,7 +162,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     GK_FNO = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_FNO = "[" Then
+                    If GK_FNO = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -173,7 +174,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     GK_FNX = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_FNX = "[" Then
+                    If GK_FNX = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -185,7 +186,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     GK_FNY = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_FNY = "[" Then
+                    If GK_FNY = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -197,12 +198,12 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     GK_FNS = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_FNS = "[" Then
+                    If GK_FNS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
                 Next
-                TeamInfo_Edit.GK_FrontNumberX.Value = Mid(str, InStr(str, "{GK}[FRONT NUMBER S]") + Len("{GK}[FRONT NUMBER S]"), ID_K_L)
+                TeamInfo_Edit.GK_FrontNumberS.Value = Mid(str, InStr(str, "{GK}[FRONT NUMBER S]") + Len("{GK}[FRONT NUMBER S]"), ID_K_L)
 
 
                 Dim GK_SNSide As String
@@ -210,7 +211,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     GK_SNSide = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_SNSide = "[" Then
+                    If GK_SNSide = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -219,14 +220,14 @@ Partial Public Class TeamInfo_Edit
                 ' existing entry in the list.
                 TeamInfo_Edit.GK_ShorNum_Side.SelectedIndex = Mid(str, InStr(str, "{GK}[SHORT NUMBER SIDE]") + Len("{GK}[SHORT NUMBER SIDE]"), ID_K_L)
 
-                ' Short number fields use a 3-character limit. "1000[" finds no "[" within offsets
-                ' 1 to 3, so only "1" is read.
+                ' Short number fields use a 3-character limit. "1000" & vbCrLf finds no CR within
+                ' offsets 1 to 3, so only "1" is read.
                 Dim GK_SNX As String
                 ID_K_L_Co = InStr(str, "{GK}[SHORT NUMBER X]") + Len("{GK}[SHORT NUMBER X]")
                 ID_K_L = 1
                 For i = 1 To 3
                     GK_SNX = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_SNX = "[" Then
+                    If GK_SNX = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -238,7 +239,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     GK_SNY = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_SNY = "[" Then
+                    If GK_SNY = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -250,7 +251,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     GK_SNS = Mid(str, ID_K_L_Co + i, 1)
-                    If GK_SNS = "[" Then
+                    If GK_SNS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -265,7 +266,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL1_Y = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_Y = "[" Then
+                    If PL1_Y = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -277,7 +278,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL1_S = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_S = "[" Then
+                    If PL1_S = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -289,7 +290,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL1_C = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_C = "[" Then
+                    If PL1_C = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -301,7 +302,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL1_KS = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_KS = "[" Then
+                    If PL1_KS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -313,7 +314,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL1_BNY = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_BNY = "[" Then
+                    If PL1_BNY = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -325,7 +326,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL1_BNS = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_BNS = "[" Then
+                    If PL1_BNS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -337,7 +338,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL1_FNO = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_FNO = "[" Then
+                    If PL1_FNO = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -350,7 +351,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL1_FNX = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_FNX = "[" Then
+                    If PL1_FNX = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -362,7 +363,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL1_FNY = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_FNY = "[" Then
+                    If PL1_FNY = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -374,12 +375,12 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL1_FNS = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_FNS = "[" Then
+                    If PL1_FNS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
                 Next
-                TeamInfo_Edit.PL1_FrontNumberX.Value = Mid(str, InStr(str, "{PL1}[FRONT NUMBER S]") + Len("{PL1}[FRONT NUMBER S]"), ID_K_L)
+                TeamInfo_Edit.PL1_FrontNumberS.Value = Mid(str, InStr(str, "{PL1}[FRONT NUMBER S]") + Len("{PL1}[FRONT NUMBER S]"), ID_K_L)
 
 
                 Dim PL1_SNSide As String
@@ -387,7 +388,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL1_SNSide = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_SNSide = "[" Then
+                    If PL1_SNSide = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -399,7 +400,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL1_SNX = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_SNX = "[" Then
+                    If PL1_SNX = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -411,7 +412,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL1_SNY = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_SNY = "[" Then
+                    If PL1_SNY = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -423,7 +424,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL1_SNS = Mid(str, ID_K_L_Co + i, 1)
-                    If PL1_SNS = "[" Then
+                    If PL1_SNS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -438,7 +439,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL2_Y = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_Y = "[" Then
+                    If PL2_Y = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -450,7 +451,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL2_S = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_S = "[" Then
+                    If PL2_S = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -462,7 +463,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL2_C = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_C = "[" Then
+                    If PL2_C = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -474,7 +475,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL2_KS = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_KS = "[" Then
+                    If PL2_KS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -486,7 +487,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL2_BNY = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_BNY = "[" Then
+                    If PL2_BNY = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -498,7 +499,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL2_BNS = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_BNS = "[" Then
+                    If PL2_BNS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -510,7 +511,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL2_FNO = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_FNO = "[" Then
+                    If PL2_FNO = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -523,7 +524,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL2_FNX = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_FNX = "[" Then
+                    If PL2_FNX = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -535,7 +536,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL2_FNY = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_FNY = "[" Then
+                    If PL2_FNY = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -547,12 +548,12 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 4
                     PL2_FNS = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_FNS = "[" Then
+                    If PL2_FNS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
                 Next
-                TeamInfo_Edit.PL2_FrontNumberX.Value = Mid(str, InStr(str, "{PL2}[FRONT NUMBER S]") + Len("{PL2}[FRONT NUMBER S]"), ID_K_L)
+                TeamInfo_Edit.PL2_FrontNumberS.Value = Mid(str, InStr(str, "{PL2}[FRONT NUMBER S]") + Len("{PL2}[FRONT NUMBER S]"), ID_K_L)
 
 
                 Dim PL2_SNSide As String
@@ -560,7 +561,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL2_SNSide = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_SNSide = "[" Then
+                    If PL2_SNSide = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -572,7 +573,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL2_SNX = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_SNX = "[" Then
+                    If PL2_SNX = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -584,7 +585,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL2_SNY = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_SNY = "[" Then
+                    If PL2_SNY = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If
@@ -596,7 +597,7 @@ Partial Public Class TeamInfo_Edit
                 ID_K_L = 1
                 For i = 1 To 3
                     PL2_SNS = Mid(str, ID_K_L_Co + i, 1)
-                    If PL2_SNS = "[" Then
+                    If PL2_SNS = vbCr Then
                         ID_K_L = i
                         Exit For
                     End If

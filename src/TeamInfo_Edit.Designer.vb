@@ -1597,7 +1597,6 @@ Partial Class TeamInfo_Edit
         'cmd_ExportTeamSetting
         '
         Me.cmd_ExportTeamSetting.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
-        Me.cmd_ExportTeamSetting.Enabled = False
         Me.cmd_ExportTeamSetting.Image = CType(resources.GetObject("cmd_ExportTeamSetting.Image"), System.Drawing.Image)
         Me.cmd_ExportTeamSetting.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.cmd_ExportTeamSetting.Location = New System.Drawing.Point(482, 573)
@@ -1610,7 +1609,6 @@ Partial Class TeamInfo_Edit
         '
         'cmd_ImportPLSetting
         '
-        Me.cmd_ImportPLSetting.Enabled = False
         Me.cmd_ImportPLSetting.Image = CType(resources.GetObject("cmd_ImportPLSetting.Image"), System.Drawing.Image)
         Me.cmd_ImportPLSetting.Location = New System.Drawing.Point(634, 573)
         Me.cmd_ImportPLSetting.Name = "cmd_ImportPLSetting"
