@@ -9,6 +9,7 @@ Imports Kit_Relink_12
 Module Harness
     Public Const Teams As Integer = 296
     Private Pump As Control
+    Private ReadOnly Pending As New List(Of Windows.Forms.Timer)
 
     ReadOnly Property MainWindow As MainForm
         Get
@@ -46,13 +47,21 @@ Module Harness
             End If
         End SyncLock
         Dim failure As Exception = Nothing
-        Pump.Invoke(New MethodInvoker(Sub()
+        Dim done = Pump.BeginInvoke(New MethodInvoker(Sub()
                                           Try
                                               body()
                                           Catch ex As Exception
                                               failure = ex
                                           End Try
+                                          ' An answer that no dialog took must not answer the next test's dialog.
+                                          Pending.ForEach(Sub(timer) timer.Dispose())
+                                          Pending.Clear()
                                       End Sub))
+        Do Until done.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(1))
+            ' A dialog that no answer took is cancelled, so that the next test can run.
+            failure = New TimeoutException("A dialog was left unanswered.")
+            Pump.BeginInvoke(New MethodInvoker(Sub() Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.DialogResult = DialogResult.Cancel)))
+        Loop
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -62,10 +71,12 @@ Module Harness
     ''' </summary>
     Sub Answer(ByVal kind As String, ByVal act As Action(Of Form))
         Dim timer As New Windows.Forms.Timer With {.Interval = 100}
+        Pending.Add(timer)
         AddHandler timer.Tick, Sub()
                                    Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.GetType().Name = kind)
                                    If dialog IsNot Nothing Then
                                        timer.Dispose()
+                                       Pending.Remove(timer)
                                        act(dialog)
                                    End If
                                End Sub
