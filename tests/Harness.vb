@@ -189,23 +189,21 @@ Module Harness
         Return CType(control, ComboBox).SelectedIndex
     End Function
 
-''' <summary>Every kit control as "name=value", to compare with Expected.</summary>
+    ''' <summary>Every kit control as "name=value", to compare with Expected.</summary>
     Function ShownKit() As List(Of String)
-        Dim all As New List(Of String)
-        For kit = 0 To 2
-            For field = 0 To Fields.Length - 1
-                all.Add(Kits(kit) & Fields(field).Name & "=" & Shown(kit, field))
-            Next
-        Next
-        Return all
+        Return EachField(AddressOf Shown)
     End Function
 
     ''' <summary>Kit controls as the synthetic file holds them, for the team that pick gives per kit and field.</summary>
     Function Expected(ByVal pick As Func(Of Integer, Integer, Integer)) As List(Of String)
+        Return EachField(Function(kit, field) KitValue(pick(kit, field), kit, field))
+    End Function
+
+    Private Function EachField(ByVal value As Func(Of Integer, Integer, Integer)) As List(Of String)
         Dim all As New List(Of String)
         For kit = 0 To 2
             For field = 0 To Fields.Length - 1
-                all.Add(Kits(kit) & Fields(field).Name & "=" & KitValue(pick(kit, field), kit, field))
+                all.Add(Kits(kit) & Fields(field).Name & "=" & value(kit, field))
             Next
         Next
         Return all
