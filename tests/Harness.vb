@@ -44,6 +44,16 @@ Module Harness
                 ui.SetApartmentState(ApartmentState.STA)
                 ui.Start()
                 ready.WaitOne()
+                ' Before the runner exits, what the tests leave open is disposed on the UI thread.
+                ' Mono's NotifyIcon does not join the form's components, so MainForm's is disposed
+                ' by itself: left to its finalizer, a shown balloon closes after the X connection.
+                AddHandler AppDomain.CurrentDomain.ProcessExit,
+                    Sub() Pump.Invoke(New MethodInvoker(Sub()
+                                                            For Each form In Application.OpenForms.Cast(Of Form).ToList()
+                                                                If TypeOf form Is MainForm Then CType(form, MainForm).NotifyIcon1.Dispose()
+                                                                form.Dispose()
+                                                            Next
+                                                        End Sub))
             End If
         End SyncLock
         Dim failure As Exception = Nothing
