@@ -126,12 +126,12 @@ Module DataManager
         End Function
         Public Shared Function Kit_ID(offset As String, Chk As ListBox, Write As Boolean)
             If Write Then
-                ' List entry 0 means no kit id and is stored as 255. Every other entry is shifted
-                ' by one, so entry 5 writes 4.
+                ' The two bytes the read branch reads: list entry 0 means no kit id and is stored
+                ' as FF FF (-1). Every other entry is shifted by one, so entry 5 writes 4.
                 If Chk.SelectedIndex = 0 Then
-                    DataManager.WriteData(MainForm.Open.FileName, offset, 255)
+                    DataManager.WriteDataU16(MainForm.Open.FileName, offset, &HFFFF)
                 Else
-                    DataManager.WriteData(MainForm.Open.FileName, offset, Chk.SelectedIndex - 1) 'modifica offset dell'id della kit 
+                    DataManager.WriteDataU16(MainForm.Open.FileName, offset, Chk.SelectedIndex - 1) 'modifica offset dell'id della kit 
                 End If
             Else
                 Dim r As String

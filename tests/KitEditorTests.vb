@@ -68,6 +68,29 @@ Public Class KitEditorTests
     End Sub
 
     <Fact>
+    Sub ApplyStoresTheTextureInBothBytesOfItsField()
+        Run(Sub()
+                OpenOptionFile(NewOptionFile())
+                ' A texture for a team without one, a Dt0f texture, and none for a team that has one.
+                Dim chosen = {(Team:=4, Entry:=7, Ids:={"5770", "5771", "5771", "5772", "Dt0c.img"}),
+                              (Team:=12, Entry:=300, Ids:={"2203", "2204", "2204", "2205", "Dt0f.img"}),
+                              (Team:=13, Entry:=0, Ids:={"No", "No", "No", "No", "No"})}
+                For Each choice In chosen
+                    EditTeam(choice.Team)
+                    Editor.KitTextureID_tmp.SelectedIndex = choice.Entry
+                    Editor.cmdApplyTeam.PerformClick()
+                Next
+                For Each choice In chosen
+                    Assert.Equal({CStr(1000 + choice.Team), "Team " & choice.Team}.Concat(choice.Ids), Row(choice.Team))
+                    Assert.Equal(choice.Entry - 1, CInt(DataManager.ReadDataInt16(WorkFile, KitOffset(choice.Team) + 2)))
+                    EditTeam(choice.Team)
+                    Assert.Equal(choice.Entry, Editor.KitTextureID.SelectedIndex)
+                    Editor.Close()
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub RefreshTagsTexturesFromTheWorkingFile()
         Run(Sub()
                 OpenOptionFile(NewOptionFile())
