@@ -130,8 +130,7 @@ Partial Public Class TeamInfo_Edit
 
     Private Sub cmd_ExportTeamSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_ExportTeamSetting.Click
         Dim strings As String = TeamImport_Export.Export
-        Save.ShowDialog()
-        If Save.FileName <> "" Then
+        If Save.ShowDialog() = DialogResult.OK AndAlso Save.FileName <> "" Then
             IO.File.WriteAllText(Save.FileName, strings)
             ' The encrypted copy is written beside the plain file, with "_Encrypt.om" added to the
             ' chosen name.
@@ -149,8 +148,7 @@ Partial Public Class TeamInfo_Edit
     End Sub
 
     Private Sub cmd_ImportPLSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_ImportPLSetting.Click
-        Open.ShowDialog()
-        If Open.FileName <> "" Then
+        If Open.ShowDialog() = DialogResult.OK AndAlso Open.FileName <> "" Then
             Dim Strings As String = IO.File.ReadAllText(Open.FileName)
             ' Import always decrypts, so it expects the encrypted copy rather than the plain
             ' export.

@@ -49,13 +49,23 @@ Public Class ExportImportTests
     End Sub
 
     <Fact>
-    Sub CancellingExportWritesNoFile()
+    Sub CancellingImportOrExportReadsAndWritesNoFile()
         Run(Sub()
                 OpenOptionFile(NewOptionFile())
                 EditTeam(40)
                 ChooseFile(Nothing)
+                Editor.cmd_ImportPLSetting.PerformClick()
+                Assert.Equal("Kit Relink 12 -UnSuccessful Import", MainWindow.NotifyIcon1.BalloonTipText)
+                Assert.Equal(Texture(40) + 1, Editor.KitTextureID.SelectedIndex)
+                Assert.Equal(Expected(Function(kit, field) 40), ShownKit())
+                Dim file = ExportTeam40()
+                IO.File.Delete(file)
+                IO.File.Delete(file & "_Encrypt.om")
+                ChooseFile(Nothing)
                 Editor.cmd_ExportTeamSetting.PerformClick()
                 Assert.EndsWith(" UnSuccessfull !", MainWindow.NotifyIcon1.BalloonTipText)
+                Assert.False(IO.File.Exists(file))
+                Assert.False(IO.File.Exists(file & "_Encrypt.om"))
                 Editor.Close()
             End Sub)
     End Sub
