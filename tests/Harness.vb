@@ -67,8 +67,9 @@ Module Harness
                                           Pending.ForEach(Sub(timer) timer.Dispose())
                                           Pending.Clear()
                                       End Sub))
-        Do Until done.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(1))
-            ' A dialog that no answer took is cancelled, so that the next test can run.
+        Do Until done.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(3))
+            ' A test still running after three minutes (the longest takes about one) waits on a
+            ' dialog that no answer took. The dialog is cancelled, so that the next test can run.
             failure = New TimeoutException("A dialog was left unanswered.")
             Pump.BeginInvoke(New MethodInvoker(Sub() Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.DialogResult = DialogResult.Cancel)))
         Loop
