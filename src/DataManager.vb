@@ -46,7 +46,7 @@ Module DataManager
         If Data < 0 Then
             Data = 0
         End If
-        Dim fs As New IO.FileStream(Application.StartupPath & "\docs\omTemp\Edit.bin", IO.FileMode.Open)
+        Dim fs As New IO.FileStream(ofFile, IO.FileMode.Open)
         Dim br As New System.IO.BinaryWriter(fs)
         fs.Seek(Offset, IO.SeekOrigin.Begin)
         br.Write(Data)

@@ -64,6 +64,12 @@ Public Class KitEditorTests
                 Array.Copy(plain, KitOffset(11), plain, KitOffset(10), 310)
                 BitConverter.GetBytes(150S).CopyTo(plain, KitOffset(10) + 2)
                 Assert.Equal(plain, saved)
+                ' The writer Apply goes through writes into the file it is handed.
+                Dim copy = Path.Combine(NewFolder(), "copy.bin")
+                IO.File.Copy(WorkFile, copy)
+                DataManager.WriteData(copy, KitOffset(10) + 102, 99)
+                Assert.Equal(99, IO.File.ReadAllBytes(copy)(KitOffset(10) + 102))
+                Assert.Equal(plain, IO.File.ReadAllBytes(WorkFile))
             End Sub)
     End Sub
 
