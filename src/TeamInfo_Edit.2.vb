@@ -111,9 +111,8 @@ Partial Public Class TeamInfo_Edit
     ''' from TeamList.SelectedIndex when the call is made.
     ''' </summary>
     Function SaveData()
-        ' A failed write is skipped and later fields are still written, so a save can be partial
-        ' without any error shown.
-        On Error Resume Next
+        ' A failed write stops the save and its error goes to the caller, so no later field is
+        ' written and Apply neither closes the editor nor reports a save.
         Dim iTemp As Integer = TeamList.SelectedIndex
         DataManager.TeamInfo.Kit_ID(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 2, KitTextureID, 1)
 

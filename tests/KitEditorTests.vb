@@ -74,6 +74,23 @@ Public Class KitEditorTests
     End Sub
 
     <Fact>
+    Sub ApplyStopsAtAFieldThatCannotBeStoredAndKeepsTheEditorOpen()
+        Run(Sub()
+                OpenOptionFile(NewOptionFile())
+                EditTeam(8)
+                Dim before = IO.File.ReadAllBytes(WorkFile)
+                ' The goalkeeper's model goes up to 260 but is stored in one byte; a field of the
+                ' second outfield kit is written after it.
+                Editor.GK_KitModel_Numer.Value = 256
+                SetShown(2, 3, 30)
+                Assert.Throws(Of OverflowException)(Sub() Editor.cmdApplyTeam.PerformClick())
+                Assert.Equal(before, IO.File.ReadAllBytes(WorkFile))
+                Assert.Single(Application.OpenForms.OfType(Of TeamInfo_Edit))
+                Editor.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub ApplyStoresTheTextureInBothBytesOfItsField()
         Run(Sub()
                 OpenOptionFile(NewOptionFile())
