@@ -107,9 +107,10 @@ Module DataManager
     Public Class TeamInfo
         Public Shared Function Name(offset As String, Text As String, Write As Boolean)
             If Write Then
-                ' Only the UTF-8 bytes of Text are written, with no terminator or padding after
-                ' them.
+                ' The UTF-8 bytes of Text fill the 23-byte name field: cut to fit, and padded with
+                ' NULs so that no byte of a longer old name is left behind.
                 Dim Returns As Byte() = (New System.Text.UTF8Encoding()).GetBytes(Text)
+                ReDim Preserve Returns(22)
                 Dim fs As New IO.FileStream(MainForm.Open.FileName, IO.FileMode.Open)
                 Dim br As New System.IO.BinaryWriter(fs)
                 fs.Seek(CLng(offset), IO.SeekOrigin.Begin)

@@ -48,8 +48,13 @@ Public Class MainWindowTests
                 OpenOptionFile(NewOptionFile())
                 DataManager.TeamInfo.Name(3065410 + 7 * 2756, "Renamed", True)
                 DataManager.WriteData(WorkFile, KitOffset(7) + 2, 0)
+                ' A shorter name leaves no old letters behind, and a longer one stops at the field's 23 bytes.
+                DataManager.TeamInfo.Name(3065410 + 8 * 2756, "Ann", True)
+                DataManager.TeamInfo.Name(3065410 + 9 * 2756, "Athletic Club Of Twenty Nine", True)
                 MainWindow.ReloadToolStripMenuItem.PerformClick()
                 Assert.Equal({"1007", "Renamed", "5758", "5759", "5759", "5760", "Dt0c.img"}, Row(7))
+                Assert.Equal("Ann", Row(8)(1))
+                Assert.Equal("Athletic Club Of Twenty", Row(9)(1))
             End Sub)
     End Sub
 
