@@ -121,13 +121,16 @@ Partial Public Class MainForm
             ' File.Open with only a mode opens the file without sharing, so the reader must be
             ' closed before the next team opens it again.
             binaryrdr = New BinaryReader(File.Open(Application.StartupPath & "\docs\omTemp\Edit.bin", FileMode.Open))
-            ' Team records are 2756 bytes apart, starting at 3065408, and each begins with a
-            ' 16-bit ID. For team 295 the ID sits at 3065408 + 295 * 2756 = 3878428.
-            binaryrdr.BaseStream.Seek(3065408 + (i * TeamOff), SeekOrigin.Begin)
+            Try
+                ' Team records are 2756 bytes apart, starting at 3065408, and each begins with a
+                ' 16-bit ID. For team 295 the ID sits at 3065408 + 295 * 2756 = 3878428.
+                binaryrdr.BaseStream.Seek(3065408 + (i * TeamOff), SeekOrigin.Begin)
 
-            Item(i) = ListView1.Items.Add(binaryrdr.ReadInt16())
-
-            binaryrdr.Close()
+                Item(i) = ListView1.Items.Add(binaryrdr.ReadInt16())
+            Finally
+                ' A file too short for the ID throws, and the reader is closed all the same.
+                binaryrdr.Close()
+            End Try
 
             Team = New UTF8Encoding
             ' The name field is 70 bytes, 2 bytes into the record, past the ID, and is cut at its
