@@ -91,7 +91,6 @@ Partial Public Class TeamInfo_Edit
     End Sub
 
     Private Sub Refresh_Face_HairBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Refresh_Face_HairBox.Click
-        Dim adjust As Boolean = False
         Dim chosen As Integer = KitTextureID.SelectedIndex
         ' The tags are built anew on the untagged entries of KitTextureID, the same list.
         For i = 0 To KitTextureID.Items.Count - 1
@@ -107,19 +106,17 @@ Partial Public Class TeamInfo_Edit
             TeamList.SelectedIndex = i
             ' The 16-bit value two bytes past the team's kit offset holds its kit index, and -1
             ' means the team has no kit.
-            Dim selectedValue As String = DataManager.ReadDataInt16(MainForm.Open.FileName, DataManager.TeamInfo.GetTeamKitOffset(TeamList.SelectedIndex) + 2)
-            If selectedValue = -1 Then
-                adjust = False
-            Else
+            Dim KitIndex As String = DataManager.ReadDataInt16(MainForm.Open.FileName, DataManager.TeamInfo.GetTeamKitOffset(TeamList.SelectedIndex) + 2)
+            If KitIndex <> -1 Then
                 ' Setting the index raises SelectedIndexChanged, which rewrites every ID box for
                 ' this team's kit.
-                KitTextureID_tmp.SelectedIndex = Val(selectedValue) + 1
-                Dim teamValue As Object = KitTextureID_tmp.SelectedItem.ToString + "[" + TeamList.Items.Item(i).ToString + "]"
+                KitTextureID_tmp.SelectedIndex = Val(KitIndex) + 1
+                Dim taggedEntry As String = KitTextureID_tmp.SelectedItem.ToString + "[" + TeamList.Items.Item(i).ToString + "]"
                 ' The entry is replaced with a copy that has the team name added in brackets. The
                 ' IDs stay at the start, so the Mid positions above still hold. Teams sharing a
                 ' kit each add their own tag.
-                KitTextureID_tmp.Items.RemoveAt(selectedValue + 1)
-                KitTextureID_tmp.Items.Insert(selectedValue + 1, teamValue)
+                KitTextureID_tmp.Items.RemoveAt(KitIndex + 1)
+                KitTextureID_tmp.Items.Insert(KitIndex + 1, taggedEntry)
             End If
         Next
         ' The loop moved the selections, so they are put back on the editor's team and texture

@@ -24,10 +24,9 @@ Partial Public Class TeamInfo_Edit
         For index = 0 To KitTextureID.Items.Count - 1
             KitTextureID_tmp.Items.Add(KitTextureID.Items.Item(index).ToString)
         Next
-        Dim Error_id As Boolean = False
         TeamList.Items.Clear()
         Dim CurrentTeamIDX As Integer
-        Dim TeamID As String
+        Dim KitIndex As String
         For CurrentTeamIDX = 0 To MainForm.TeamList.Items.Count - 1
             TeamList.Items.Add(MainForm.TeamList.Items.Item(CurrentTeamIDX).ToString)
         Next
@@ -35,21 +34,19 @@ Partial Public Class TeamInfo_Edit
         For index = 0 To TeamList.Items.Count - 1
             TeamList.SelectedIndex = index
             ' This reads the same field, at kit offset + 2, that LoadData passes to Kit_ID.
-            TeamID = DataManager.ReadDataInt16(MainForm.Open.FileName, DataManager.TeamInfo.GetTeamKitOffset(TeamList.SelectedIndex) + 2)
+            KitIndex = DataManager.ReadDataInt16(MainForm.Open.FileName, DataManager.TeamInfo.GetTeamKitOffset(TeamList.SelectedIndex) + 2)
             ' A stored -1 means no texture, and that team adds no tag.
-            If TeamID = -1 Then
-                Error_id = False
-            Else
+            If KitIndex <> -1 Then
                 ' The + 1 skips the "No" entry. For example, ID 0 selects index 1, "5758 - 5759 -
                 ' Dt0c.img".
-                KitTextureID_tmp.SelectedIndex = Val(TeamID) + 1
+                KitTextureID_tmp.SelectedIndex = Val(KitIndex) + 1
                 ' The tag is added to the current text. When several teams share a texture, their
                 ' names pile up on one entry, as in "...[A][B]".
-                Dim tmp As Object = KitTextureID_tmp.SelectedItem.ToString & "[" & TeamList.Items.Item(index).ToString & "]"
+                Dim taggedEntry As String = KitTextureID_tmp.SelectedItem.ToString & "[" & TeamList.Items.Item(index).ToString & "]"
                 ' The item is removed and inserted again at the same index, so the list order and
                 ' the index mapping stay the same.
-                KitTextureID_tmp.Items.RemoveAt(TeamID + 1)
-                KitTextureID_tmp.Items.Insert(TeamID + 1, tmp)
+                KitTextureID_tmp.Items.RemoveAt(KitIndex + 1)
+                KitTextureID_tmp.Items.Insert(KitIndex + 1, taggedEntry)
             End If
         Next
         ' The loop moved the selection, so it is put back on the team the main form shows before
