@@ -69,7 +69,7 @@ Partial Public Class TeamInfo_Edit
     End Sub
     ''' <summary>
     ''' Fills the controls from the selected team's kit block. The last argument False reads.
-    ''' SaveData passes 1 with the same offsets, so both must change together.
+    ''' SaveData passes True with the same offsets, so both must change together.
     ''' </summary>
     Function LoadData()
         ' A failing field does not stop the rest. Its control keeps whatever it showed before.
@@ -111,28 +111,28 @@ Partial Public Class TeamInfo_Edit
         ' A failed write stops the save and its error goes to the caller, so no later field is
         ' written and Apply neither closes the editor nor reports a save.
         Dim iTemp As Integer = TeamList.SelectedIndex
-        DataManager.TeamInfo.Kit_ID(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 2, KitTextureID, 1)
+        DataManager.TeamInfo.Kit_ID(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 2, KitTextureID, True)
 
-        DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 104, GK_KitStyle_cmb, 1)
-        DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 102, GK_KitModel_Numer, 1)
-        DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 73, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 94, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 95, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 75, GK_Name_OnOff, GK_NameY, GK_NameS, GK_NameC, 1)
-        DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 86, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 87, GK_BackNumberY, GK_BackNumberS, 1)
-        DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 77, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 89, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 88, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 90, GK_FrontNumber_OnOff, GK_FrontNumberX, GK_FrontNumberY, GK_FrontNumberS, 1)
-        DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 78, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 92, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 91, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 93, GK_ShorNum_Side, GK_ShorNumX, GK_ShorNumY, GK_ShorNumS, 1)
+        DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 104, GK_KitStyle_cmb, True)
+        DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 102, GK_KitModel_Numer, True)
+        DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 73, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 94, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 95, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 75, GK_Name_OnOff, GK_NameY, GK_NameS, GK_NameC, True)
+        DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 86, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 87, GK_BackNumberY, GK_BackNumberS, True)
+        DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 77, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 89, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 88, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 90, GK_FrontNumber_OnOff, GK_FrontNumberX, GK_FrontNumberY, GK_FrontNumberS, True)
+        DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 78, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 92, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 91, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 93, GK_ShorNum_Side, GK_ShorNumX, GK_ShorNumY, GK_ShorNumS, True)
 
-        DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 206, PL1_KitStyle_cmb, 1)
-        DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 204, PL1_KitModel_Numer, 1)
-        DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 175, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 196, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 197, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 177, PL1_Name_OnOff, PL1_NameY, PL1_NameS, PL1_NameC, 1)
-        DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 188, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 189, PL1_BackNumberY, PL1_BackNumberS, 1)
-        DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 179, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 191, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 190, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 192, PL1_FrontNumber_OnOff, PL1_FrontNumberX, PL1_FrontNumberY, PL1_FrontNumberS, 1)
-        DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 180, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 194, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 193, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 195, PL1_ShorNum_Side, PL1_ShorNumX, PL1_ShorNumY, PL1_ShorNumS, 1)
+        DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 206, PL1_KitStyle_cmb, True)
+        DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 204, PL1_KitModel_Numer, True)
+        DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 175, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 196, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 197, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 177, PL1_Name_OnOff, PL1_NameY, PL1_NameS, PL1_NameC, True)
+        DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 188, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 189, PL1_BackNumberY, PL1_BackNumberS, True)
+        DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 179, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 191, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 190, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 192, PL1_FrontNumber_OnOff, PL1_FrontNumberX, PL1_FrontNumberY, PL1_FrontNumberS, True)
+        DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 180, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 194, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 193, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 195, PL1_ShorNum_Side, PL1_ShorNumX, PL1_ShorNumY, PL1_ShorNumS, True)
 
-        DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 308, PL2_KitStyle_cmb, 1)
-        DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 306, PL2_KitModel_Numer, 1)
-        DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 277, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 298, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 299, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 279, PL2_Name_OnOff, PL2_NameY, PL2_NameS, PL2_NameC, 1)
-        DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 290, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 291, PL2_BackNumberY, PL2_BackNumberS, 1)
-        DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 281, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 293, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 292, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 294, PL2_FrontNumber_OnOff, PL2_FrontNumberX, PL2_FrontNumberY, PL2_FrontNumberS, 1)
-        DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 282, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 296, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 295, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 297, PL2_ShorNum_Side, PL2_ShorNumX, PL2_ShorNumY, PL2_ShorNumS, 1)
+        DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 308, PL2_KitStyle_cmb, True)
+        DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 306, PL2_KitModel_Numer, True)
+        DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 277, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 298, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 299, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 279, PL2_Name_OnOff, PL2_NameY, PL2_NameS, PL2_NameC, True)
+        DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 290, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 291, PL2_BackNumberY, PL2_BackNumberS, True)
+        DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 281, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 293, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 292, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 294, PL2_FrontNumber_OnOff, PL2_FrontNumberX, PL2_FrontNumberY, PL2_FrontNumberS, True)
+        DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 282, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 296, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 295, DataManager.TeamInfo.GetTeamKitOffset(iTemp) + 297, PL2_ShorNum_Side, PL2_ShorNumX, PL2_ShorNumY, PL2_ShorNumS, True)
     End Function
     ''' <summary>
     ''' Saving happens first, so MainForm.LoadTeam after Close reads the updated file.
