@@ -150,7 +150,7 @@ Module DataManager
             ' Kit blocks are 310 bytes apart from a fixed base. For example, index 3 gives 2861488
             ' + 930 = 2862418.
             Dim offset As Object = 2861488
-            offset += CInt(index * 310)
+            offset += index * 310
             Return offset
         End Function
         Public Class KitInfo

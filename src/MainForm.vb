@@ -105,8 +105,7 @@ Partial Public Class MainForm
 
         Dim TeamOff As Integer = 2756
         Dim TeamStart As Integer = 3065410
-        Dim TeamOK As String
-        Dim Team As UTF8Encoding
+        Dim TeamName As String
 
         Dim i As Integer
 
@@ -132,15 +131,14 @@ Partial Public Class MainForm
                 binaryrdr.Close()
             End Try
 
-            Team = New UTF8Encoding
             ' The name field is 70 bytes, 2 bytes into the record, past the ID, and is cut at its
             ' first null. It is read from complete_OF, while the ID is read from Edit.bin on disk,
             ' so both must hold the same bytes. For team 295 this needs complete_OF to reach byte
             ' 3878500.
-            TeamOK = (Team.GetString(complete_OF, TeamStart + (i * TeamOff), 70)).Split(vbNullChar)(0)
-            Item(i).SubItems.Add(TeamOK)
+            TeamName = ((New UTF8Encoding).GetString(complete_OF, TeamStart + (i * TeamOff), 70)).Split(vbNullChar)(0)
+            Item(i).SubItems.Add(TeamName)
 
-            TeamList.Items.Add(TeamOK)
+            TeamList.Items.Add(TeamName)
 
 
             DataManager.TeamInfo.Kit_ID(DataManager.TeamInfo.GetTeamKitOffset(i) + 2, KitTextureID, False)
@@ -176,7 +174,7 @@ Partial Public Class MainForm
     Private Sub ListView1_DoubleClick(sender As System.Object, e As System.EventArgs) Handles ListView1.DoubleClick
 
         lblINDEX.Text = Convert.ToString(ListView1.SelectedIndices(0))
-        TeamList.SelectedIndex = Convert.ToString(ListView1.SelectedIndices(0))
+        TeamList.SelectedIndex = ListView1.SelectedIndices(0)
 
         If lblINDEX.Text = "" Then
             NotifyIcon1.BalloonTipIcon = ToolTipIcon.Error
@@ -185,7 +183,7 @@ Partial Public Class MainForm
             NotifyIcon1.ShowBalloonTip(5000)
             Exit Sub
         Else
-            TeamList.SelectedIndex = Convert.ToString(ListView1.SelectedIndices(0))
+            TeamList.SelectedIndex = ListView1.SelectedIndices(0)
         End If
 
 
