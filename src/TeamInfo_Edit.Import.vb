@@ -21,8 +21,6 @@ Partial Public Class TeamInfo_Edit
                 Dim ID_K As String
                 Dim ID_K_L As Integer
                 Dim ID_K_L_Co As Integer
-                ID_K_L_Co = 0
-                ID_K_L = 1
                 ' InStr gives the 1-based start of the tag, so adding the tag length points at the
                 ' first value character. If the tag is absent, InStr returns 0 and this points
                 ' into the opening text, not at a value. Every tag must therefore be present.
